@@ -1,0 +1,48 @@
+Imports System.Configuration
+Imports System.Net
+
+Public Class Update_Manager
+
+    Private downloadAddress As String
+
+    Private Sub Update_Manager_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Label1.Text = "Current version: " + Me.ProductVersion
+    End Sub
+
+    ''' <summary>
+    ''' The file at UpdateUrl holds the latest version on its first line and its download address on
+    ''' the second.
+    ''' </summary>
+    Private Sub HuraButton3_Click(sender As Object, e As EventArgs) Handles HuraButton3.Click
+        Try
+            Dim lines() As String = New WebClient().DownloadString(ConfigurationManager.AppSettings("UpdateUrl")).Split(New Char() {vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            downloadAddress = lines(1).Trim()
+            If New Version(lines(0).Trim()) > New Version(Me.ProductVersion) Then
+                Label2.Text = "A newer version (" + lines(0).Trim() + ") is available!"
+                HuraButton4.Enabled = True
+            Else
+                Label2.Text = "You have the latest version."
+                HuraButton4.Enabled = False
+            End If
+        Catch ex As Exception
+            MsgBox("Error: " + ex.Message)
+        End Try
+    End Sub
+
+    Private Sub HuraButton4_Click(sender As Object, e As EventArgs) Handles HuraButton4.Click
+        Try
+            Process.Start(downloadAddress)
+        Catch ex As Exception
+            MsgBox("Error: " + ex.Message)
+        End Try
+    End Sub
+
+    Private Sub HuraButton1_Click(sender As Object, e As EventArgs) Handles HuraButton1.Click
+        Me.Close()
+    End Sub
+
+    Private Sub HuraButton2_Click(sender As Object, e As EventArgs) Handles HuraButton2.Click
+        Me.WindowState = FormWindowState.Minimized
+        Me.ShowInTaskbar = True
+    End Sub
+End Class
