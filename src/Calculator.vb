@@ -266,8 +266,8 @@ Public Class Calculator
 
     Private Sub HuraButton5_Click(sender As Object, e As EventArgs) Handles HuraButton5.Click
 
-        ' Does nothing while valHolder1 is 0, including when 0 was entered as the left operand.
-        If HuraTextBox1.Text.Length <> 0 AndAlso valHolder1 <> 0 Then
+        ' Does nothing unless an operation is pending.
+        If HuraTextBox1.Text.Length <> 0 AndAlso calcFunc <> String.Empty Then
 
             CalculateTotals()
             ' Clearing calcFunc makes the next operator take the display as a fresh left operand.
@@ -299,8 +299,8 @@ Public Class Calculator
 
             If HuraTextBox1.Text.Length > 0 Then
 
-                valHolder1 = -1 * HuraTextBox1.Text
-                HuraTextBox1.Text = valHolder1
+                tmpValue = -1 * HuraTextBox1.Text
+                HuraTextBox1.Text = tmpValue
 
             End If
 
