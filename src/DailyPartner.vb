@@ -48,8 +48,8 @@ Public Class DailyPartner
             MsgBox("Error:  " + ex.Message + " [ Check if you have a microphone plugged in! ] [ The program won't work without one. ] ", MsgBoxStyle.Critical)
         End Try
 
-        ' This reads the name from the Login form's TextBox1. The greetings join it to their words
-        ' with no space, so "Hello" and "Sam" are spoken as "HelloSam".
+        ' This reads the name from the Login form's TextBox1. The greetings speak it after their
+        ' words, so "Hello" and "Sam" are spoken as "Hello Sam".
         TextBox1.Text = Login.TextBox1.Text
 
         Try
@@ -85,7 +85,7 @@ Public Class DailyPartner
         End Try
 
         Dim sp As New SpeechSynthesizer
-        sp.SpeakAsync("Hello" + TextBox1.Text)
+        sp.SpeakAsync("Hello " + TextBox1.Text)
 
     End Sub
 
@@ -110,15 +110,15 @@ Public Class DailyPartner
 
             Case "Hello"
                 Dim sp As New SpeechSynthesizer
-                sp.SpeakAsync("Hey" + TextBox1.Text)
+                sp.SpeakAsync("Hey " + TextBox1.Text)
 
             Case "Hey"
                 Dim sp As New SpeechSynthesizer
-                sp.SpeakAsync("Hello" + TextBox1.Text)
+                sp.SpeakAsync("Hello " + TextBox1.Text)
 
             Case "Hi"
                 Dim sp As New SpeechSynthesizer
-                sp.SpeakAsync("Hi there!" + TextBox1.Text)
+                sp.SpeakAsync("Hi there! " + TextBox1.Text)
 
             Case "Hide"
                 Dim sp As New SpeechSynthesizer
@@ -157,11 +157,11 @@ Public Class DailyPartner
 
             Case "What time is it?"
                 Dim sp As New SpeechSynthesizer
-                sp.SpeakAsync("The time is" + DateTime.Now.ToShortTimeString)
+                sp.SpeakAsync("The time is " + DateTime.Now.ToShortTimeString)
 
             Case "What day is today?"
                 Dim sp As New SpeechSynthesizer
-                sp.SpeakAsync("Today is" + DateTime.Now.ToLongDateString)
+                sp.SpeakAsync("Today is " + DateTime.Now.ToLongDateString)
 
             Case "Close"
                 Dim sp As New SpeechSynthesizer
