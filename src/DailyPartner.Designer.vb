@@ -23,6 +23,7 @@ Partial Class DailyPartner
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DailyPartner))
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.HuraForm1 = New Daily_Partner.HuraForm()
         Me.HuraButton3 = New Daily_Partner.HuraButton()
@@ -232,6 +233,8 @@ Partial Class DailyPartner
         '
         'NotifyIcon1
         '
+        Me.NotifyIcon1.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.NotifyIcon1.Icon = CType(resources.GetObject("NotifyIcon1.Icon"), System.Drawing.Icon)
         Me.NotifyIcon1.Text = "NotifyIcon1"
         Me.NotifyIcon1.Visible = True
         '
