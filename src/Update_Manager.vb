@@ -5,8 +5,13 @@ Public Class Update_Manager
 
     Private downloadAddress As String
 
+    ''' <summary>
+    ''' The program's own version, 1.0.0.5.
+    ''' </summary>
+    Private ReadOnly CurrentVersion As Version = GetType(Update_Manager).Assembly.GetName().Version
+
     Private Sub Update_Manager_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Label1.Text = "Current version: " + Me.ProductVersion
+        Label1.Text = "Current version: " + CurrentVersion.ToString()
     End Sub
 
     ''' <summary>
@@ -17,7 +22,7 @@ Public Class Update_Manager
         Try
             Dim lines() As String = New WebClient().DownloadString(ConfigurationManager.AppSettings("UpdateUrl")).Split(New Char() {vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
             downloadAddress = lines(1).Trim()
-            If New Version(lines(0).Trim()) > New Version(Me.ProductVersion) Then
+            If New Version(lines(0).Trim()) > CurrentVersion Then
                 Label2.Text = "A newer version (" + lines(0).Trim() + ") is available!"
                 HuraButton4.Enabled = True
             Else
