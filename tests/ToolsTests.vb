@@ -77,7 +77,7 @@ Public Class ToolsTests
 
     <Fact>
     Sub EmailIsSentToEachRecipient()
-        Dim server As New TcpListener(IPAddress.Loopback, 8025)
+        Dim server As New TcpListener(IPAddress.Loopback, 8125)
         server.Start()
         Dim conversation As Task(Of String) = Task.Run(Function() Converse(server))
         Use(Function(f) f.Email, Sub(w)
@@ -186,12 +186,12 @@ Public Class ToolsTests
     <Fact>
     Sub UpdateManagerComparesTheServedVersionWithItsOwn()
         Using server As New HttpListener
-            server.Prefixes.Add("http://127.0.0.1:8026/")
+            server.Prefixes.Add("http://127.0.0.1:8126/")
             server.Start()
             For Each served In {"1.0.0.6", "1.0.0.5"}
                 Dim answer = Task.Run(Sub()
                                           Dim context = server.GetContext()
-                                          Dim body = Text.Encoding.ASCII.GetBytes(served + vbLf + "http://127.0.0.1:8026/DailyPartner.zip" + vbLf)
+                                          Dim body = Text.Encoding.ASCII.GetBytes(served + vbLf + "http://127.0.0.1:8126/DailyPartner.zip" + vbLf)
                                           context.Response.OutputStream.Write(body, 0, body.Length)
                                           context.Response.Close()
                                       End Sub)

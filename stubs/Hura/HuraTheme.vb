@@ -155,13 +155,12 @@ Public Class HuraTextBox
         Normal
     End Enum
 
-    Private ReadOnly Box As New TextBox With {.BorderStyle = BorderStyle.None, .Dock = DockStyle.Fill}
+    Private ReadOnly Box As New TextBox With {.BorderStyle = BorderStyle.None}
     Public Property BorderColour As Color = Color.FromArgb(180, 180, 180)
     Public Property Style As Styles = Styles.Normal
 
     Public Sub New()
         SetStyle(ControlStyles.SupportsTransparentBackColor, True)
-        Padding = New Padding(5)
         Controls.Add(Box)
     End Sub
 
@@ -237,6 +236,12 @@ Public Class HuraTextBox
             Box.UseSystemPasswordChar = value
         End Set
     End Property
+
+    ' The text box sits inside the border: centred when it holds one line, filling it otherwise.
+    Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+        MyBase.OnLayout(e)
+        Box.SetBounds(5, If(Multiline, 5, (Height - Box.Height) \ 2), Width - 10, If(Multiline, Height - 10, Box.Height))
+    End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         e.Graphics.Clear(BackgroundColour)
