@@ -66,7 +66,7 @@ Public Class HuraButton
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
         e.Graphics.Clear(If(pressed, PressedColour, If(hovered, HoverColour, BaseColour)))
         e.Graphics.DrawRectangle(New Pen(BorderColour), 0, 0, Width - 1, Height - 1)
-        TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, FontColour, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, FontColour, Color.Gainsboro), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
     End Sub
 
     Protected Overrides Sub OnMouseEnter(e As EventArgs)
