@@ -32,10 +32,11 @@ Public Class ProgramTests
             main.SetApartmentState(ApartmentState.STA)
             main.Start()
             Dim first As Form = Nothing
-            Do Until first IsNot Nothing
+            For wait = 1 To 100
                 Thread.Sleep(100)
                 first = Application.OpenForms.Cast(Of Form).FirstOrDefault()
-            Loop
+                If first IsNot Nothing Then Exit For
+            Next
             first.Invoke(Sub()
                              CType(first, Login).TextBox1.Text = "Sam"
                              CType(first, Login).HuraButton3.PerformClick()
