@@ -81,15 +81,16 @@ Module UI
         Dim spoken As String = ""
         WaitFor(Function()
                     spoken = Speaker.ToString()
-                    Return spoken.Contains(text)
+                    If Not spoken.Contains(text) Then Return False
+                    Speaker.GetStringBuilder().Clear()
+                    Return True
                 End Function, "speech: " + text)
-        Speaker.GetStringBuilder().Clear()
         Return spoken
     End Function
 
     Sub Forget()
         Thread.Sleep(300)
-        Speaker.GetStringBuilder().Clear()
+        Heard("")
     End Sub
 
     ''' <summary>
