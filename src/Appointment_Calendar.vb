@@ -7,11 +7,10 @@ Public Class Appointment_Calendar
         Return MonthCalendar1.SelectionStart.ToString("yyyy-MM-dd")
     End Function
 
-    Private Sub Appointment_Calendar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        HuraTextBox1.Text = GetSetting("DailyPartner", "Appointments", DayKey(), "")
-    End Sub
-
-    Private Sub MonthCalendar1_DateChanged(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar1.DateChanged
+    ''' <summary>
+    ''' Shows what was saved for the chosen day, today's when the window opens.
+    ''' </summary>
+    Private Sub MonthCalendar1_DateChanged(sender As Object, e As EventArgs) Handles MyBase.Load, MonthCalendar1.DateChanged
         HuraTextBox1.Text = GetSetting("DailyPartner", "Appointments", DayKey(), "")
     End Sub
 
