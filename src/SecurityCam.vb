@@ -287,6 +287,7 @@ Public Class SecurityCam
 
     Private Sub HuraComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles HuraComboBox2.SelectedIndexChanged
         SaveSetting("TSecCam", "Settings", "COM", HuraComboBox2.Text)
+        SerialPort1.PortName = HuraComboBox2.Text
     End Sub
 
     Private Sub HuraButton4_Click(sender As Object, e As EventArgs) Handles HuraButton4.Click

@@ -247,4 +247,15 @@ Public Class ToolsTests
              End Function)
     End Sub
 
+    <Fact>
+    Sub SecurityCamDialsOnTheChosenPort()
+        Run(Sub()
+                Using w As New Daily_Partner.SecurityCam
+                    w.HuraComboBox2.Items.Add("COM7")
+                    w.HuraComboBox2.SelectedItem = "COM7"
+                    Assert.Equal("COM7", w.SerialPort1.PortName)
+                End Using
+            End Sub)
+    End Sub
+
 End Class
