@@ -37,7 +37,8 @@ Namespace System.Speech.Recognition
         ''' punctuation, or Nothing.
         ''' </summary>
         Friend Overridable Function Match(line As String) As String
-            Return phrases.Find(Function(p) Words(p) = Words(line))
+            Dim heard = Words(line)
+            Return phrases.Find(Function(p) Words(p) = heard)
         End Function
 
         Private Shared Function Words(text As String) As String
