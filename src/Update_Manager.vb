@@ -21,9 +21,10 @@ Public Class Update_Manager
     Private Sub HuraButton3_Click(sender As Object, e As EventArgs) Handles HuraButton3.Click
         Try
             Dim lines() As String = New WebClient().DownloadString(ConfigurationManager.AppSettings("UpdateUrl")).Split(New Char() {vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            Dim latest = lines(0).Trim()
             downloadAddress = lines(1).Trim()
-            If New Version(lines(0).Trim()) > CurrentVersion Then
-                Label2.Text = "A newer version (" + lines(0).Trim() + ") is available!"
+            If New Version(latest) > CurrentVersion Then
+                Label2.Text = "A newer version (" + latest + ") is available!"
                 HuraButton4.Enabled = True
             Else
                 Label2.Text = "You have the latest version."
