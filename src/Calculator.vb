@@ -259,6 +259,7 @@ Public Class Calculator
             HuraTextBox1.Text = tmpValue
 
             hasDecimal = False
+            inputStatus = True
 
         End If
 
@@ -287,6 +288,7 @@ Public Class Calculator
             tmpValue = 1 / tmpValue
             HuraTextBox1.Text = tmpValue
             hasDecimal = False
+            inputStatus = True
 
         End If
 
@@ -329,6 +331,12 @@ Public Class Calculator
     End Sub
 
     Private Sub HuraButton3_Click(sender As Object, e As EventArgs) Handles HuraButton3.Click
+
+        ' A point after a shown result starts a new number, as a digit does.
+        If inputStatus = True Then
+            HuraTextBox1.Text = String.Empty
+            inputStatus = False
+        End If
 
         If inputStatus = False Then
 

@@ -43,6 +43,8 @@ Public Class CalculatorTests
         Assert.Equal("4", Calculate("1", "6", "√"))
         Assert.Equal("0.25", Calculate("4", "1/x"))
         Assert.Equal("2", Calculate("5", "+", "3", "+/-", "="))
+        Assert.Equal("2", Calculate("1", "6", "√", "2"))
+        Assert.Equal("0.5", Calculate("4", "1/x", ".", "5"))
     End Sub
 
     <Fact>
@@ -50,6 +52,7 @@ Public Class CalculatorTests
         Assert.Equal("0.", Calculate("."))
         Assert.Equal("1.5", Calculate("1", ".", ".", "5"))
         Assert.Equal("2", Calculate("1", ".", "5", "+", ".", "5", "="))
+        Assert.Equal("8.5", Calculate("5", "+", "3", "=", "+", ".", "5", "="))
     End Sub
 
     <Fact>
