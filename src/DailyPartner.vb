@@ -10,8 +10,8 @@ Public Class DailyPartner
     ''' </summary>
     Private Declare Function mciSendString Lib "winmm.dll" Alias "mciSendStringA" (
     ByVal Command As String, ByVal ReturnString As String,
-    ByVal ReturnLength As Long, ByVal hWnd As Long
-) As Long
+    ByVal ReturnLength As Integer, ByVal hWnd As IntPtr
+) As Integer
 
     ''' <summary>
     ''' WithEvents is what lets the Handles clauses below attach to the engine's events.
