@@ -138,8 +138,9 @@ Public Class SecurityCam
             SetWindowPos(hHwnd, 1, 0, 0, Me.PictureBox1.Width, Me.PictureBox1.Height, 6)
 
         Else
-            'Error connecting to device close window
+            'Error connecting to device close window and report it to the caller
             DestroyWindow(hHwnd)
+            Throw New Exception("The camera could not be connected.")
 
         End If
 
@@ -175,6 +176,13 @@ Public Class SecurityCam
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Dim curpic As Bitmap = imgcap()
+        ' A tick whose copy brought no frame is skipped. If arming got none, the first frame that
+        ' comes becomes the reference.
+        If curpic Is Nothing Then Exit Sub
+        If Origpic Is Nothing Then
+            Origpic = curpic
+            Exit Sub
+        End If
         Dim diffcount As Integer = 0
         ' Only every 30th pixel in each direction is sampled. A 640x480 reference gives 22 x 16 =
         ' 352 samples, and the current frame must be at least as large as the reference.
@@ -222,11 +230,13 @@ Public Class SecurityCam
                     SerialPort1.WriteLine("ATD" & TextBox1.Text & vbCr)
 
 
-                Catch
-
+                Catch ex As Exception
+                    MsgBox("Error: " + ex.Message)
                 End Try
             End If
         End If
+        ' Each tick copies a new bitmap from the clipboard, so it is released once compared.
+        curpic.Dispose()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -245,7 +255,8 @@ Public Class SecurityCam
         ' Armed or disarmed state is read from the button caption.
         If Button3.Text.Contains("En") Then
             dialer = HuraCheckBox3.Checked
-            ' The reference frame is taken once, when the watch is armed. Every tick compares
+            ' The reference frame is taken once, when the watch is armed (or at the first tick that
+            ' gets a frame, if this copy brought none). Every tick compares
             ' against it, not against the previous frame, so a lasting change keeps triggering the
             ' alarm each second.
             Origpic = imgcap()
