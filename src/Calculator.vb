@@ -332,12 +332,6 @@ Public Class Calculator
 
     Private Sub HuraButton3_Click(sender As Object, e As EventArgs) Handles HuraButton3.Click
 
-        ' A point after a shown result starts a new number, as a digit does.
-        If inputStatus = True Then
-            HuraTextBox1.Text = String.Empty
-            inputStatus = False
-        End If
-
         If inputStatus = False Then
 
             If hasDecimal = False Then
@@ -358,6 +352,13 @@ Public Class Calculator
 
                 End If
             End If
+
+        Else
+
+            ' A point after a shown result starts a new number, as a digit does.
+            HuraTextBox1.Text = "0."
+            hasDecimal = True
+            inputStatus = False
 
         End If
 
