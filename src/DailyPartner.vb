@@ -24,7 +24,7 @@ Public Class DailyPartner
             ' This throws when no input device is present. Every later grammar step is then
             ' skipped, but the rest of Load still runs.
             reco.SetInputToDefaultAudioDevice()
-            Dim rcx As New SrgsGrammar.SrgsDocument
+            Dim grammarDoc As New SrgsGrammar.SrgsDocument
             Dim srg As New SrgsGrammar.SrgsRule("dictionary")
             ' This list is the only set of phrases the engine can report. Each entry needs a
             ' matching Case in reco_SpeechRecognized.
@@ -35,12 +35,12 @@ Public Class DailyPartner
                                                          "Restart", "Log Off", "Open CD Drive", "Close CD Drive", "Open Security Camera", "Thank You", _
                                                          "Clean my Computer", "Open Youtube", "Open Maps", "Minimize to System Tray", "Open Speech to Text")
             srg.Add(sro)
-            rcx.Rules.Add(srg)
+            grammarDoc.Rules.Add(srg)
             ' The Grammar constructor needs a root rule, and the root must be one of the rules
-            ' added to rcx.
-            rcx.Root = srg
+            ' added to grammarDoc.
+            grammarDoc.Root = srg
 
-            reco.LoadGrammar(New Grammar(rcx))
+            reco.LoadGrammar(New Grammar(grammarDoc))
             ' This listens for one phrase only. reco_RecognizeCompleted starts the next round.
             reco.RecognizeAsync()
 
@@ -326,10 +326,8 @@ Public Class DailyPartner
             Case "Open CD Drive"
                 Try
                     ' The "cdaudio" device is the default CD drive. Passing a return length of 0
-                    ' means no reply text is wanted, so s2 is never read.
-                    Dim s1 As String = "set cdaudio door open"
-                    Dim s2 As String = 0
-                    mciSendString(s1, s2, 0, 0)
+                    ' means no reply text is wanted, so the return string is never read.
+                    mciSendString("set cdaudio door open", 0, 0, 0)
                 Catch ex As Exception
                     MsgBox("Error: " + ex.Message)
                 End Try
@@ -338,9 +336,7 @@ Public Class DailyPartner
             Case "Close CD Drive"
                 Try
                     ' This mirrors Open CD Drive, with "closed" instead of "open".
-                    Dim s1 As String = "set cdaudio door closed"
-                    Dim s2 As String = 0
-                    mciSendString(s1, s2, 0, 0)
+                    mciSendString("set cdaudio door closed", 0, 0, 0)
                 Catch ex As Exception
                     MsgBox("Error: " + ex.Message)
                 End Try
