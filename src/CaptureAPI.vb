@@ -21,7 +21,7 @@ Module CaptureAPI
 
     Public Declare Function SetWindowPos Lib "user32" (ByVal hwnd As Integer, ByVal hWndInsertAfter As Integer, ByVal x As Integer, ByVal y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
 
-    Public Declare Function DestroyWindow Lib "user32" (ByVal hndw As Integer) As Boolean
+    Public Declare Function DestroyWindow Lib "user32" (ByVal hwnd As Integer) As Boolean
 
     Public Declare Function capCreateCaptureWindowA Lib "avicap32.dll" (ByVal lpszWindowName As String, ByVal dwStyle As Integer, ByVal x As Integer, ByVal y As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hWndParent As Integer, ByVal nID As Integer) As Integer
 

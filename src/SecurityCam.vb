@@ -115,8 +115,6 @@ Public Class SecurityCam
 
     Private Sub OpenPreviewWindow()
 
-        Dim iHeight As Integer = Me.PictureBox1.Height
-        Dim iWidth As Integer = Me.PictureBox1.Width
         Dim strProgID As String = CStr(iDevice)
 
         hHwnd = capCreateCaptureWindowA(strProgID,
@@ -169,7 +167,7 @@ Public Class SecurityCam
         SendMessage(hHwnd, WM_CAP_EDIT_COPY, 0, 0)
         Dim d As IDataObject = Clipboard.GetDataObject()
         If d.GetDataPresent(GetType(System.Drawing.Bitmap)) Then
-            bmp = CType(d.GetData(GetType(System.Drawing.Bitmap)), Image)
+            bmp = d.GetData(GetType(System.Drawing.Bitmap))
         End If
         Return bmp
     End Function
