@@ -254,9 +254,8 @@ Public Class SecurityCam
         If Button3.Text.Contains("En") Then
             dialer = HuraCheckBox3.Checked
             ' The reference frame is taken once, when the watch is armed (or at the first tick that
-            ' gets a frame, if this copy brought none). Every tick compares
-            ' against it, not against the previous frame, so a lasting change keeps triggering the
-            ' alarm each second.
+            ' gets a frame, if this copy brought none). Every tick compares against it, not against
+            ' the previous frame, so a lasting change keeps triggering the alarm each second.
             Origpic = imgcap()
             Timer1.Start()
             Button3.Text = "Disable Security Camera"
